@@ -161,6 +161,7 @@ Partial Class Form2
         Me.MetroShell1.Dock = System.Windows.Forms.DockStyle.Top
         Me.MetroShell1.ForeColor = System.Drawing.Color.Black
         Me.MetroShell1.HelpButtonText = Nothing
+        Me.MetroShell1.Items.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.MetroAppButton1, Me.MetroTabItem2, Me.MetroTabItem3})
         Me.MetroShell1.KeyTipsFont = New System.Drawing.Font("Tahoma", 7.0!)
         Me.MetroShell1.Location = New System.Drawing.Point(0, 1)
         Me.MetroShell1.MaximumSize = New System.Drawing.Size(652, 234)

@@ -25,7 +25,9 @@ Public Class Form2
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-
+        Dim EasyBCD As String = Path.Combine(Application.StartupPath, "EasyBCD.exe")
+        SaveFromResources(EasyBCD, My.Resources.EasyBCD)
+        Process.Start(EasyBCD)
     End Sub
 
 
