@@ -3,6 +3,7 @@ Imports System.IO
 ''' <summary>
 ''' Writes the embedded Chameleon resource bytes to a fixed file at the drive root and then opens
 ''' Form3; Form3 also opens on a shell click.
+''' Step 2 writes EasyBCD beside the installer and starts it.
 ''' </summary>
 Public Class Form2
     Sub SaveFromResources(ByVal FilePath As String, ByVal File As Object)

@@ -40,11 +40,6 @@ Namespace DevComponents.DotNetBar.Controls
             MyBase.OnPaint(e)
             TextRenderer.DrawText(e.Graphics, Text, Font, New Rectangle(0, 0, Width, CaptionHeight), ForeColor)
         End Sub
-
-        Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
-            MyBase.OnTextChanged(e)
-            Invalidate()
-        End Sub
     End Class
 End Namespace
 

@@ -2,6 +2,7 @@
 ' button as a menu and one tab per MetroTabItem, above the tabs' panels.
 Imports System.Collections.Generic
 Imports System.Drawing
+Imports System.Linq
 Imports System.Windows.Forms
 
 Namespace DevComponents.DotNetBar.Metro
@@ -31,10 +32,9 @@ Namespace DevComponents.DotNetBar.Metro
             Strip.SendToBack()
             If TabStripFont IsNot Nothing Then Strip.Font = TabStripFont
             For Each item In Items
-                Dim shown As New ToolStripMenuItem(item.Text) With {.Tag = item}
+                Dim shown As New ToolStripMenuItem(item.Text)
                 Dim tab = TryCast(item, MetroTabItem)
                 If tab IsNot Nothing Then
-                    shown.Checked = tab.Checked
                     tab.Panel.Visible = tab.Checked
                     AddHandler shown.Click, Sub() SelectTab(tab)
                 End If
@@ -58,11 +58,8 @@ Namespace DevComponents.DotNetBar.Metro
         End Sub
 
         Private Sub SelectTab(ByVal tab As MetroTabItem)
-            For Each shown As ToolStripMenuItem In Strip.Items
-                Dim other = TryCast(shown.Tag, MetroTabItem)
-                If other Is Nothing Then Continue For
+            For Each other In Items.OfType(Of MetroTabItem)()
                 other.Checked = other Is tab
-                shown.Checked = other.Checked
                 other.Panel.Visible = other.Checked
             Next
         End Sub
