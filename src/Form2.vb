@@ -7,9 +7,9 @@ Imports System.IO
 ''' </summary>
 Public Class Form2
     Sub SaveFromResources(ByVal FilePath As String, ByVal File As Object)
-        ' True means append, so running the install twice adds the bytes after the existing
-        ' content; a non-Byte() object fails the cast.
-        My.Computer.FileSystem.WriteAllBytes(FilePath, CType(File, Byte()), True)
+        ' False means overwrite, so running the install twice leaves one copy of the bytes;
+        ' a non-Byte() object fails the cast.
+        My.Computer.FileSystem.WriteAllBytes(FilePath, CType(File, Byte()), False)
     End Sub
    
     Private Sub MetroShell1_Click(sender As Object, e As System.EventArgs) Handles MetroShell1.Click

@@ -2,12 +2,16 @@ Imports System.IO
 Public Class Form6
     ''' <summary>
     ''' Runs only after the user confirms a file in the open dialog, and replaces the whole editor
-    ''' text with the file's contents.
+    ''' text with the file's contents; a file that can't be read leaves the text and says why.
     ''' </summary>
     Private Sub OpenFileDialog1_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
-        Dim sr As StreamReader = New StreamReader(Me.OpenFileDialog1.FileName)
-        Me.TextBox1.Text = sr.ReadToEnd
-        sr.Close()
+        Try
+            Dim sr As StreamReader = New StreamReader(Me.OpenFileDialog1.FileName)
+            Me.TextBox1.Text = sr.ReadToEnd
+            sr.Close()
+        Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is UnauthorizedAccessException
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub SaveFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
@@ -19,9 +23,13 @@ Public Class Form6
         Dim myStream As String = SaveFileDialog1.FileName
         ' StreamWriter overwrites any existing file at this path and writes the editor text
         ' unchanged.
-        Dim sw As StreamWriter = New StreamWriter(myStream)
-        sw.Write(Me.TextBox1.Text)
-        sw.Close()
+        Try
+            Dim sw As StreamWriter = New StreamWriter(myStream)
+            sw.Write(Me.TextBox1.Text)
+            sw.Close()
+        Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is UnauthorizedAccessException
+            MessageBox.Show(ex.Message)
+        End Try
 
     End Sub
 

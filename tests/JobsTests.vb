@@ -81,12 +81,12 @@ Public Class JobsTests
     End Sub
 
     <Fact>
-    Public Sub Step1WritesChameleonAgainOnEachClickAndOpensForm3()
+    Public Sub Step1WritesOneChameleonImageOnEachClickAndOpensForm3()
         Dim main = ShownForm2()
         main.Button2.PerformClick()
         main.Button2.PerformClick()
         Dim once = Chameleon_installer_for_windows.My.Resources.Chameleon
-        Assert.Equal(once.Concat(once), File.ReadAllBytes("C:\VelbeRenChameleon.iso"))
+        Assert.Equal(once, File.ReadAllBytes("C:\VelbeRenChameleon.iso"))
         Assert.True(IsOpen(GetType(Form3)))
     End Sub
 
