@@ -20,11 +20,10 @@ Public Class Form6
         SaveFileDialog1.Filter = "Plist files (*.plist)|*.plist"
         SaveFileDialog1.FilterIndex = 2
         SaveFileDialog1.RestoreDirectory = True
-        Dim myStream As String = SaveFileDialog1.FileName
-        ' StreamWriter overwrites any existing file at this path and writes the editor text
+        ' StreamWriter overwrites any existing file at the chosen path and writes the editor text
         ' unchanged.
         Try
-            Dim sw As StreamWriter = New StreamWriter(myStream)
+            Dim sw As StreamWriter = New StreamWriter(SaveFileDialog1.FileName)
             sw.Write(Me.TextBox1.Text)
             sw.Close()
         Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is UnauthorizedAccessException
